@@ -101,7 +101,7 @@ Public Class Form1
                 ElseIf Not sidetotal >= 40 Then
                     ' Only the heavier side counts, and the target is 1.5 times it. For example,
                     ' 12t and 8t give 12 + 6 = 18t per machine.
-                    If weight1 > weight2 Then
+                    If weight1 >= weight2 Then
                         attach = Math.Round(Val(weight1) / 2, 2)
                         total2.Text = "Total Load = " & Math.Round(Val(load1.Text) + Val(load2.Text), 2) & "t"
                         Target.Text = "As per COP008, Issue 6 (August 2015), section 1.6, the target S.W.L. per machine = " & Math.Round(Val(weight1) + Val(attach), 2) & "t"
@@ -114,8 +114,6 @@ Public Class Form1
                         swl1.Text = Math.Round(Val(weight2) + Val(attach), 2) & "t"
                         swl2.Text = swl1.Text
                     End If
-                    ' Equal weights match neither branch above, so the swl boxes keep the blank
-                    ' text set when Uneven was checked.
                     Call sleeptimer()
                     swl1.Visible = True
                     swl1.ForeColor = Color.DarkOrange
@@ -204,7 +202,7 @@ Public Class Form1
             load1.Visible = False
             load2.Visible = False
             swl1.Visible = False
-            swl1.Visible = False
+            swl2.Visible = False
             Label5.Visible = False
             Label6.Visible = False
             total.Visible = False
