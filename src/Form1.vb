@@ -90,10 +90,10 @@ Public Class Form1
                 Dim weight2 As Decimal
                 Dim attach As Decimal
                 Dim sidetotal As Decimal
-                ' Unlike Val, assigning text to Decimal uses the current culture and throws if the
-                ' text is not a number.
-                weight1 = load1.Text
-                weight2 = load2.Text
+                ' As in the Even branch, Val reads only the leading number, so text that is not a
+                ' number counts as 0.
+                weight1 = Val(load1.Text)
+                weight2 = Val(load2.Text)
                 ' The 40t limit here covers both machines' loads together.
                 sidetotal = Math.Round(Val(load1.Text) + Val(load2.Text), 2)
                 If sidetotal >= 40 Then

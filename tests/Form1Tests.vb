@@ -78,6 +78,7 @@ Public Class Form1Tests
     <InlineData("12", "8", "18t")>
     <InlineData("8", "12", "18t")>
     <InlineData("10", "10", "15t")>
+    <InlineData("12t", "8", "18t")>
     Public Sub UnevenLoadGivesHeavierSidePlusHalf(ByVal machineA As String, ByVal machineB As String, ByVal target As String)
         Enter(False, machineA, machineB)
         calculator.Button1.PerformClick()
