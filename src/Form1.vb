@@ -46,17 +46,17 @@ Public Class Form1
                 If Val(loadkg.Text) >= 40 Then
                     MsgBox("Please enter a load less than 40t", MsgBoxStyle.Information)
                 ElseIf Val(loadkg.Text) < 40 Then
-                    Dim attachment As Decimal
-                    Dim twicesafe As Decimal
-                    Dim forward As Decimal
-                    attachment = Math.Round(Val(loadkg.Text) + Val(attach.Text), 2)
+                    Dim totalLoad As Decimal
+                    Dim halfLoad As Decimal
+                    Dim quarterLoad As Decimal
+                    totalLoad = Math.Round(Val(loadkg.Text) + Val(attach.Text), 2)
                     ' The target is half the total plus a quarter of it, so 0.75 of the total. For
                     ' example, a 20t load and a 2t attachment make 22t, and 11t + 5.5t gives 16.5t
                     ' per machine.
-                    twicesafe = (Val(attachment) / 2)
-                    forward = (Val(twicesafe) / 2)
+                    halfLoad = (Val(totalLoad) / 2)
+                    quarterLoad = (Val(halfLoad) / 2)
                     total.Text = "Total Load = " & Math.Round(Val(loadkg.Text) + Val(attach.Text), 2) & "t"
-                    swl1.Text = Math.Round(Val(twicesafe) + Val(forward), 2) & "t"
+                    swl1.Text = Math.Round(Val(halfLoad) + Val(quarterLoad), 2) & "t"
                     ' Both machines get the same target.
                     swl2.Text = swl1.Text
                     ' Blocks the UI thread for half a second before the results appear, and the
@@ -88,7 +88,7 @@ Public Class Form1
             Else
                 Dim weight1 As Decimal
                 Dim weight2 As Decimal
-                Dim attach As Decimal
+                Dim halfHeavierLoad As Decimal
                 Dim sidetotal As Decimal
                 ' As in the Even branch, Val reads only the leading number, so text that is not a
                 ' number counts as 0.
@@ -102,16 +102,16 @@ Public Class Form1
                     ' Only the heavier side counts, and the target is 1.5 times it. For example,
                     ' 12t and 8t give 12 + 6 = 18t per machine.
                     If weight1 >= weight2 Then
-                        attach = Math.Round(Val(weight1) / 2, 2)
+                        halfHeavierLoad = Math.Round(Val(weight1) / 2, 2)
                         total2.Text = "Total Load = " & Math.Round(Val(load1.Text) + Val(load2.Text), 2) & "t"
-                        Target.Text = "As per COP008, Issue 6 (August 2015), section 1.6, the target S.W.L. per machine = " & Math.Round(Val(weight1) + Val(attach), 2) & "t"
-                        swl1.Text = Math.Round(Val(weight1) + Val(attach), 2) & "t"
+                        Target.Text = "As per COP008, Issue 6 (August 2015), section 1.6, the target S.W.L. per machine = " & Math.Round(Val(weight1) + Val(halfHeavierLoad), 2) & "t"
+                        swl1.Text = Math.Round(Val(weight1) + Val(halfHeavierLoad), 2) & "t"
                         swl2.Text = swl1.Text
                     ElseIf weight2 > weight1 Then
-                        attach = Math.Round(Val(weight2) / 2, 2)
+                        halfHeavierLoad = Math.Round(Val(weight2) / 2, 2)
                         total2.Text = "Total Load = " & Math.Round(Val(load1.Text) + Val(load2.Text), 2) & "t"
-                        Target.Text = "As per COP008, Issue 6 (August 2015), section 1.6, the target S.W.L. per machine = " & Math.Round(Val(weight2) + Val(attach), 2) & "t"
-                        swl1.Text = Math.Round(Val(weight2) + Val(attach), 2) & "t"
+                        Target.Text = "As per COP008, Issue 6 (August 2015), section 1.6, the target S.W.L. per machine = " & Math.Round(Val(weight2) + Val(halfHeavierLoad), 2) & "t"
+                        swl1.Text = Math.Round(Val(weight2) + Val(halfHeavierLoad), 2) & "t"
                         swl2.Text = swl1.Text
                     End If
                     Call sleeptimer()
