@@ -5,7 +5,7 @@ Public Class Form1
     ''' Even or Uneven is picked.
     ''' </summary>
     Public Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.Text = "COP008 Tandem Lift Calculator - v" & My.Application.Info.Version.ToString & "  -  " & My.Application.Info.Copyright.ToString
+        Me.Text = "COP008 Tandem Lift Calculator - v" & My.Application.Info.Version.ToString & "  -  " & My.Application.Info.Copyright
         Label4.Text = ""
         Button2.Visible = False
         Label9.Visible = False
