@@ -182,7 +182,7 @@ Public Class Form1
     ''' Switching to Even clears every input and result, including the Uneven ones, so values from
     ''' the other mode never carry into a calculation.
     ''' </summary>
-    Public Sub Even_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Even.CheckedChanged
+    Public Sub Even_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Even.CheckedChanged
         If Even.Checked = True Then
             Label4.ForeColor = Color.Blue
             Label4.Text = "Please enter the Total Load to be lifted and the weight of all attachments (including Quick Hitch), then press Calculate"
